@@ -72,9 +72,10 @@ Public Class MainWindowTests
                     window.WindowState = FormWindowState.Minimized
                     Assert.True(WaitFor(Function() window.WindowState = FormWindowState.Minimized))
                     Dim before = window.PeltetoTabControl.TabCount
-                    SiteItem(window, site).PerformClick()
+                    Dim item = SiteItem(window, site)
+                    item.PerformClick()
                     Assert.True(WaitFor(Function() window.WindowState = FormWindowState.Normal), site & " left the window minimised")
-                    AssertNewSiteTab(window, SiteItem(window, site).Text, before)
+                    AssertNewSiteTab(window, item.Text, before)
                 Next
             End Sub)
     End Sub
@@ -88,9 +89,10 @@ Public Class MainWindowTests
                 Sub(window)
                     Dim screenWidth = Screen.FromControl(window).WorkingArea.Width
                     Assert.True(window.Width < screenWidth)
-                    SiteItem(window, site).PerformClick()
+                    Dim item = SiteItem(window, site)
+                    item.PerformClick()
                     Assert.True(WaitFor(Function() window.Width >= screenWidth), site & " did not maximise the window")
-                    AssertNewSiteTab(window, SiteItem(window, site).Text, 1)
+                    AssertNewSiteTab(window, item.Text, 1)
                 End Sub)
         Next
     End Sub
