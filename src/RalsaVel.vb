@@ -336,7 +336,9 @@ Public Class RalsaVel
     Public Sub CloseTabToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseTabToolStripButton.Click
         ' This removes whatever tab is selected, including the Home tab, which nothing shown here
         ' adds back.
+        Dim closedTab As TabPage = PeltetoTabControl.SelectedTab
         PeltetoTabControl.Controls.Remove(PeltetoTabControl.SelectedTab) 'Remove the currently selected tab
+        If closedTab IsNot Nothing Then closedTab.Dispose() 'Free the page and its browser
     End Sub
 
     Private Sub RalsaVelNotifyIcon_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles RalsaVelNotifyIcon.MouseDoubleClick
@@ -365,7 +367,9 @@ Public Class RalsaVel
     Private Sub CloseTabToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseTabToolStripMenuItem.Click
         ' This does the same as the Close Tab button. Keep the two handlers in step. This menu
         ' item carries the Del shortcut that the button's tooltip mentions.
+        Dim closedTab As TabPage = PeltetoTabControl.SelectedTab
         PeltetoTabControl.Controls.Remove(PeltetoTabControl.SelectedTab) 'Remove the currently selected tab
+        If closedTab IsNot Nothing Then closedTab.Dispose() 'Free the page and its browser
     End Sub
 
     Private Sub HomeTabPage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HomeTabPage.Click

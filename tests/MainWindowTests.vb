@@ -107,9 +107,12 @@ Public Class MainWindowTests
                 tabs.SelectedTab = window.HomeTabPage
                 window.CloseTabToolStripButton.PerformClick()
                 Assert.Equal({twitter}, tabs.TabPages.Cast(Of TabPage)())
+                Assert.True(window.HomeTabPage.IsDisposed)
+                Dim browser = twitter.Controls(0)
                 tabs.SelectedTab = twitter
                 window.CloseTabToolStripMenuItem.PerformClick()
                 Assert.Equal(0, tabs.TabCount)
+                Assert.True(browser.IsDisposed)
             End Sub)
     End Sub
 
