@@ -334,8 +334,7 @@ Public Class RalsaVel
 
     'Code to close a tab
     Public Sub CloseTabToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseTabToolStripButton.Click
-        ' This removes whatever tab is selected, including the Home tab, which nothing shown here
-        ' adds back.
+        ' This removes whatever tab is selected, including the Home tab, which nothing adds back.
         Dim closedTab As TabPage = PeltetoTabControl.SelectedTab
         PeltetoTabControl.Controls.Remove(PeltetoTabControl.SelectedTab) 'Remove the currently selected tab
         If closedTab IsNot Nothing Then closedTab.Dispose() 'Free the page and its browser
